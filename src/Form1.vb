@@ -1,5 +1,7 @@
 Public Class Form1
     Dim ans As Integer
+    ' Height factor of the form's auto-scaling: yDV and yDVorg scale the designer positions by it.
+    Dim sy As Single = 1
     ''' <summary>
     ''' Draws a new problem, clears every entry box, then picks the layout by quotient size.
     ''' </summary>
@@ -275,26 +277,26 @@ L1:
     ''' dividend and Button3 and Button4 make the two subtractions.
     ''' </summary>
     Private Sub yDV()
-        ComboBox7.Top = 76
+        ComboBox7.Top = 76 * sy
         ComboBox8.Top = ComboBox7.Top
         ComboBox9.Top = ComboBox7.Top
         ComboBox7.Text = TextBox1.Text
         ComboBox8.Text = TextBox2.Text
         ComboBox9.Text = TextBox3.Text
 
-        ComboBox10.Top = 124
+        ComboBox10.Top = 124 * sy
         ComboBox11.Top = ComboBox10.Top
         ComboBox12.Top = ComboBox10.Top
 
-        ComboBox17.Top = 183
+        ComboBox17.Top = 183 * sy
         ComboBox16.Top = ComboBox17.Top
 
-        ComboBox14.Top = 232
+        ComboBox14.Top = 232 * sy
         ComboBox13.Top = ComboBox14.Top
 
-        Button3.Top = 162
-        Button4.Top = 270
-        ComboBox15.Top = 290
+        Button3.Top = 162 * sy
+        Button4.Top = 270 * sy
+        ComboBox15.Top = 290 * sy
         ComboBox19.Top = ComboBox15.Top
     End Sub
     ''' <summary>
@@ -302,31 +304,36 @@ L1:
     ''' cleared because Button2 fills them in this layout.
     ''' </summary>
     Private Sub yDVorg()
-        ComboBox7.Top = 183
+        ComboBox7.Top = 183 * sy
         ComboBox8.Top = ComboBox7.Top
         ComboBox9.Top = ComboBox7.Top
         ComboBox7.Text = ""
         ComboBox8.Text = ""
         ComboBox9.Text = ""
 
-        ComboBox10.Top = 232
+        ComboBox10.Top = 232 * sy
         ComboBox11.Top = ComboBox10.Top
         ComboBox12.Top = ComboBox10.Top
 
-        ComboBox17.Top = 290
+        ComboBox17.Top = 290 * sy
         ComboBox16.Top = ComboBox17.Top
 
-        ComboBox14.Top = 339
+        ComboBox14.Top = 339 * sy
         ComboBox13.Top = ComboBox14.Top
 
-        Button3.Top = 270
-        Button4.Top = 381
-        ComboBox15.Top = 409
+        Button3.Top = 270 * sy
+        Button4.Top = 381 * sy
+        ComboBox15.Top = 409 * sy
         ComboBox19.Top = ComboBox15.Top
 
     End Sub
 
     Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+    End Sub
+
+    Protected Overrides Sub ScaleControl(ByVal factor As System.Drawing.SizeF, ByVal specified As System.Windows.Forms.BoundsSpecified)
+        MyBase.ScaleControl(factor, specified)
+        sy *= factor.Height
     End Sub
 End Class
