@@ -260,8 +260,10 @@ L1:
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Only init runs here, so the designer positions stay. These match the three-digit layout
-        ' that RadioButton1, checked by default, asks for.
+        ' Only Randomize and init run here, so the designer positions stay. These match the
+        ' three-digit layout that RadioButton1, checked by default, asks for. Randomize seeds Rnd
+        ' from the clock, so each start draws another series of problems.
+        Randomize()
         Call init()
     End Sub
 
