@@ -1,6 +1,7 @@
 Public Class Form1
     Dim ans As Integer
-    ' Height factor of the form's auto-scaling: yDV and yDVorg scale the designer positions by it.
+    ' Height factor of the form's auto-scaling: twoDigitLayout and threeDigitLayout scale the
+    ' designer positions by it.
     Dim sy As Single = 1
     ''' <summary>
     ''' Draws a new problem, clears every entry box, then picks the layout by quotient size.
@@ -25,12 +26,12 @@ Public Class Form1
         ComboBox16.Text = ""
         ComboBox17.Text = ""
         ComboBox19.Text = ""
-        ' The layout step runs after the boxes are cleared, because yDV refills ComboBox7 to
-        ' ComboBox9 with the dividend digits.
+        ' The layout step runs after the boxes are cleared, because twoDigitLayout refills
+        ' ComboBox7 to ComboBox9 with the dividend digits.
         If ans < 100 Then
-            Call yDV()
+            Call twoDigitLayout()
         Else
-            Call yDVorg()
+            Call threeDigitLayout()
         End If
 
     End Sub
@@ -278,7 +279,7 @@ L1:
     ''' Two-digit quotient layout. The rows move up one step, so ComboBox7 to ComboBox9 hold the
     ''' dividend and Button3 and Button4 make the two subtractions.
     ''' </summary>
-    Private Sub yDV()
+    Private Sub twoDigitLayout()
         ComboBox7.Top = 76 * sy
         ComboBox8.Top = ComboBox7.Top
         ComboBox9.Top = ComboBox7.Top
@@ -305,7 +306,7 @@ L1:
     ''' Restores the designer positions for a three-digit quotient. ComboBox7 to ComboBox9 are
     ''' cleared because Button2 fills them in this layout.
     ''' </summary>
-    Private Sub yDVorg()
+    Private Sub threeDigitLayout()
         ComboBox7.Top = 183 * sy
         ComboBox8.Top = ComboBox7.Top
         ComboBox9.Top = ComboBox7.Top
