@@ -44,7 +44,7 @@ Public Class Form1
             ' remainder. Rnd * 999 stays below 999, so the dividend is at most 998. With divisor 7
             ' and Rnd 0.5, ans is 71 and the dividend 497.
             ans = Int(Rnd() * 999 / Val(TextBox11.Text))
-            Dim anw As Integer = Val(TextBox11.Text) * ans
+            Dim dividend As Integer = Val(TextBox11.Text) * ans
             cnt += 1
             ' Gives up with a message after 1000 rejected draws rather than looping forever.
             If cnt > 1000 Then
@@ -55,25 +55,25 @@ Public Class Form1
             ' needs a quotient below 100. Mixed mode needs only a dividend of at least 100.
             ' Jumping to L1 draws again.
             If RadioButton1.Checked = True Then
-                If ans < 100 Or anw < 100 Then
+                If ans < 100 Or dividend < 100 Then
                     GoTo L1
                 End If
             End If
             If RadioButton2.Checked Then
-                If ans >= 100 Or anw < 100 Then
+                If ans >= 100 Or dividend < 100 Then
                     GoTo L1
                 End If
             End If
             If RadioButton3.Checked Then
-                If anw < 100 Then
+                If dividend < 100 Then
                     GoTo L1
                 End If
             End If
             ' The checks above make the dividend 100 to 998, so it always has three digits and
             ' Substring(2, 1) is in range.
-            TextBox1.Text = anw.ToString.Substring(0, 1)
-            TextBox2.Text = anw.ToString.Substring(1, 1)
-            TextBox3.Text = anw.ToString.Substring(2, 1)
+            TextBox1.Text = dividend.ToString.Substring(0, 1)
+            TextBox2.Text = dividend.ToString.Substring(1, 1)
+            TextBox3.Text = dividend.ToString.Substring(2, 1)
             Label2.Text = ans
             Exit Do
 L1:
@@ -162,10 +162,10 @@ L1:
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Val reads an empty box as 0, so a product entered only in the hundreds box, such as 7
         ' under 847, gives 847 - 700 = 147.
-        Dim tot As Integer = Val(TextBox1.Text) * 100 + Val(TextBox2.Text) * 10 + Val(TextBox3.Text)
-        Dim two As Integer = Val(ComboBox4.Text) * 100 + Val(ComboBox5.Text) * 10 + Val(ComboBox6.Text)
-        Dim ttele As Integer = tot - two
-        If ttele < 0 Then
+        Dim upper As Integer = Val(TextBox1.Text) * 100 + Val(TextBox2.Text) * 10 + Val(TextBox3.Text)
+        Dim product As Integer = Val(ComboBox4.Text) * 100 + Val(ComboBox5.Text) * 10 + Val(ComboBox6.Text)
+        Dim diff As Integer = upper - product
+        If diff < 0 Then
             ComboBox7.Text = ""
             ComboBox8.Text = ""
             ComboBox9.Text = ""
@@ -174,11 +174,11 @@ L1:
         End If
         ' Str puts a leading space before a non-negative number, hence Trim. Padding and then
         ' Right keeps exactly three digits, so 47 becomes "047".
-        Dim ss As String = "000" & Str(ttele).Trim
-        ss = Microsoft.VisualBasic.Right(ss, 3)
-        ComboBox7.Text = ss.Substring(0, 1)
-        ComboBox8.Text = ss.Substring(1, 1)
-        ComboBox9.Text = ss.Substring(2, 1)
+        Dim digits As String = "000" & Str(diff).Trim
+        digits = Microsoft.VisualBasic.Right(digits, 3)
+        ComboBox7.Text = digits.Substring(0, 1)
+        ComboBox8.Text = digits.Substring(1, 1)
+        ComboBox9.Text = digits.Substring(2, 1)
     End Sub
 
     Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
@@ -210,20 +210,20 @@ L1:
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim tot As Integer = Val(ComboBox7.Text) * 100 + Val(ComboBox8.Text) * 10 + Val(ComboBox9.Text)
-        Dim two As Integer = Val(ComboBox10.Text) * 100 + Val(ComboBox11.Text) * 10 + Val(ComboBox12.Text)
-        Dim ttele As Integer = tot - two
-        If ttele < 0 Then
+        Dim upper As Integer = Val(ComboBox7.Text) * 100 + Val(ComboBox8.Text) * 10 + Val(ComboBox9.Text)
+        Dim product As Integer = Val(ComboBox10.Text) * 100 + Val(ComboBox11.Text) * 10 + Val(ComboBox12.Text)
+        Dim diff As Integer = upper - product
+        If diff < 0 Then
             ComboBox16.Text = ""
             ComboBox17.Text = ""
             MsgBox("引き算できません")
             Exit Sub
         End If
         ' ComboBox17 takes the tens digit and ComboBox16 the units, opposite to their numbering.
-        Dim ss As String = "00" & Str(ttele).Trim
-        ss = Microsoft.VisualBasic.Right(ss, 2)
-        ComboBox17.Text = ss.Substring(0, 1)
-        ComboBox16.Text = ss.Substring(1, 1)
+        Dim digits As String = "00" & Str(diff).Trim
+        digits = Microsoft.VisualBasic.Right(digits, 2)
+        ComboBox17.Text = digits.Substring(0, 1)
+        ComboBox16.Text = digits.Substring(1, 1)
         If ComboBox16.Text = "0" And ComboBox17.Text = "0" Then
             MsgBox("○正解です！！")
         End If
@@ -242,19 +242,19 @@ L1:
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim tot As Integer = Val(ComboBox17.Text) * 10 + Val(ComboBox16.Text)
-        Dim two As Integer = Val(ComboBox14.Text) * 10 + Val(ComboBox13.Text)
-        Dim ttele As Integer = tot - two
-        If ttele < 0 Then
+        Dim upper As Integer = Val(ComboBox17.Text) * 10 + Val(ComboBox16.Text)
+        Dim product As Integer = Val(ComboBox14.Text) * 10 + Val(ComboBox13.Text)
+        Dim diff As Integer = upper - product
+        If diff < 0 Then
             ComboBox15.Text = ""
             ComboBox19.Text = ""
             MsgBox("引き算できません")
             Exit Sub
         End If
-        Dim ss As String = "00" & Str(ttele).Trim
-        ss = Microsoft.VisualBasic.Right(ss, 2)
-        ComboBox15.Text = ss.Substring(0, 1)
-        ComboBox19.Text = ss.Substring(1, 1)
+        Dim digits As String = "00" & Str(diff).Trim
+        digits = Microsoft.VisualBasic.Right(digits, 2)
+        ComboBox15.Text = digits.Substring(0, 1)
+        ComboBox19.Text = digits.Substring(1, 1)
         If ComboBox15.Text = "0" And ComboBox19.Text = "0" Then
             MsgBox("○正解です！！")
         End If
